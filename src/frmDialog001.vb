@@ -19,7 +19,7 @@ Public Class frmDialog001
     End Sub
     Private Sub btnOK_Click(sender As System.Object, e As System.EventArgs) Handles btnOK.Click
         ' ControlBox is off, so this button is the only visible way to close the dialog.
-        Me.Dispose()
+        Me.Close()
     End Sub
     Private Sub Lnklbl_LinkClicked(sender As System.Object, e As LinkLabelLinkClickedEventArgs) Handles Lnklbl.LinkClicked
         Try
