@@ -116,8 +116,10 @@ Public Class frmLot6
             ' once.
             StopFlg1 = False
 
-            ' Returns only after stop, since the loop runs inside this click handler.
+            ' Returns only after stop and the end of the pass, since the loop runs inside this click
+            ' handler; only then may Start be clicked again.
             StartRun1()
+            btnStart.Enabled = True
         Catch ex As Exception
             Throw
         End Try
@@ -130,7 +132,6 @@ Public Class frmLot6
         Try
             StopFlg1 = True
 
-            btnStart.Enabled = True
             btnEND.Enabled = True
             btnPotit.Enabled = True
             btnNum1.Enabled = False

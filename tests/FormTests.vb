@@ -68,10 +68,12 @@ Public Class FormTests
                         Later(1500, Sub()
                                         during = States(main)
                                         DirectCast(main.Controls("btnNum1"), Button).PerformClick()
+                                        ' The pass still runs: a start now would nest a second loop.
+                                        during &= "|" & States(main)
                                     End Sub)
                         DirectCast(main.Controls("btnStart"), Button).PerformClick()
                         ' Nothing before the stop click means the loop never pumped messages.
-                        Assert.Equal("False,False,False,True", during)
+                        Assert.Equal("False,False,False,True|False,True,True,False", during)
                         Assert.Equal("True,True,True,False", States(main))
                         For i As Integer = 0 To 5
                             Assert.InRange(CInt(main.Controls("lblNum" & (i + 1)).Text), lows(i), highs(i))
