@@ -19,7 +19,7 @@ Partial Class frmLot6
     Friend WithEvents lblNum3 As System.Windows.Forms.Label
     Friend WithEvents lblNum4 As System.Windows.Forms.Label
     Friend WithEvents lblNum5 As System.Windows.Forms.Label
-    Friend WithEvents btnNum1 As System.Windows.Forms.Button
+    Friend WithEvents btnStop As System.Windows.Forms.Button
     Friend WithEvents lblNum6 As System.Windows.Forms.Label
     Friend WithEvents btnEND As System.Windows.Forms.Button
     Friend WithEvents btnPotit As System.Windows.Forms.Button
@@ -36,7 +36,7 @@ Partial Class frmLot6
         Me.lblNum3 = New System.Windows.Forms.Label
         Me.lblNum4 = New System.Windows.Forms.Label
         Me.lblNum5 = New System.Windows.Forms.Label
-        Me.btnNum1 = New System.Windows.Forms.Button
+        Me.btnStop = New System.Windows.Forms.Button
         Me.lblNum6 = New System.Windows.Forms.Label
         Me.btnStart = New System.Windows.Forms.Button
         Me.btnEND = New System.Windows.Forms.Button
@@ -98,18 +98,18 @@ Partial Class frmLot6
         Me.lblNum5.TabIndex = 4
         Me.lblNum5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'btnNum1
+        'btnStop
         '
-        Me.btnNum1.BackColor = System.Drawing.Color.Aquamarine
-        Me.btnNum1.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.btnNum1.Image = CType(resources.GetObject("btnNum1.Image"), System.Drawing.Image)
-        Me.btnNum1.Location = New System.Drawing.Point(333, 120)
-        Me.btnNum1.Name = "btnNum1"
-        Me.btnNum1.Size = New System.Drawing.Size(120, 72)
-        Me.btnNum1.TabIndex = 5
-        Me.btnNum1.Text = "ストップ"
-        Me.btnNum1.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.btnNum1.UseVisualStyleBackColor = False
+        Me.btnStop.BackColor = System.Drawing.Color.Aquamarine
+        Me.btnStop.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.btnStop.Image = CType(resources.GetObject("btnStop.Image"), System.Drawing.Image)
+        Me.btnStop.Location = New System.Drawing.Point(333, 120)
+        Me.btnStop.Name = "btnStop"
+        Me.btnStop.Size = New System.Drawing.Size(120, 72)
+        Me.btnStop.TabIndex = 5
+        Me.btnStop.Text = "ストップ"
+        Me.btnStop.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.btnStop.UseVisualStyleBackColor = False
         '
         'lblNum6
         '
@@ -169,7 +169,7 @@ Partial Class frmLot6
         Me.Controls.Add(Me.btnEND)
         Me.Controls.Add(Me.btnStart)
         Me.Controls.Add(Me.lblNum6)
-        Me.Controls.Add(Me.btnNum1)
+        Me.Controls.Add(Me.btnStop)
         Me.Controls.Add(Me.lblNum5)
         Me.Controls.Add(Me.lblNum4)
         Me.Controls.Add(Me.lblNum3)

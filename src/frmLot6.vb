@@ -34,7 +34,7 @@ Public Class frmLot6
             While (StopFlg1 = False)
 
                 Me.Cursor = Cursors.Help
-                btnNum1.Cursor = Cursors.Hand
+                btnStop.Cursor = Cursors.Hand
 
                 For i As Integer = 1 To 43
                     ' The upper bound is exclusive, so the panels get 1–6, 7–13, 14–20, 21–26,
@@ -110,7 +110,7 @@ Public Class frmLot6
             btnStart.Enabled = False
             btnEND.Enabled = False
             btnPotit.Enabled = False
-            btnNum1.Enabled = True
+            btnStop.Enabled = True
 
             ' Reset is needed, otherwise a start after a previous stop would leave the loop at
             ' once.
@@ -126,15 +126,15 @@ Public Class frmLot6
     End Sub
 
     ''' <summary>
-    ''' lot6クリック
+    ''' ストップクリック
     ''' </summary>
-    Private Sub btnNum1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNum1.Click
+    Private Sub btnStop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnStop.Click
         Try
             StopFlg1 = True
 
             btnEND.Enabled = True
             btnPotit.Enabled = True
-            btnNum1.Enabled = False
+            btnStop.Enabled = False
 
             System.Windows.Forms.Application.DoEvents()
         Catch ex As Exception

@@ -53,7 +53,7 @@ Public Class FormTests
     End Sub
 
     Private Shared Function States(main As Form) As String
-        Return String.Join(",", From name In {"btnStart", "btnEND", "btnPotit", "btnNum1"}
+        Return String.Join(",", From name In {"btnStart", "btnEND", "btnPotit", "btnStop"}
                                 Select main.Controls(name).Enabled)
     End Function
 
@@ -67,7 +67,7 @@ Public Class FormTests
                         Dim during As String = Nothing
                         Later(1500, Sub()
                                         during = States(main)
-                                        DirectCast(main.Controls("btnNum1"), Button).PerformClick()
+                                        DirectCast(main.Controls("btnStop"), Button).PerformClick()
                                         ' The pass still runs: a start now would nest a second loop.
                                         during &= "|" & States(main)
                                     End Sub)
