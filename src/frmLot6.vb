@@ -21,12 +21,10 @@ Public Class frmLot6
     Private Sub StartRun1()
 
         Dim rnd As New System.Random
-        Dim dat As Integer = 0
 
         Try
 
             Dim intNum1 As Integer = 0
-            Dim intNum2 As Integer = 0
 
             ' Checked once per full pass, so after stop the panels finish the current round of all
             ' six before the loop ends. Stop is seen only because the DoEvents calls let its click
